@@ -107,6 +107,7 @@ Public Class frmMain
 
         ' Uppdatera text i Form1.ActiveForm-rad längst ner på sidan
         synolorApp.frm.SetCaptionAndStatusBar(Me, StatusStrip1, Nothing)
+        Nad_show()
 
     End Sub
     Private Sub Modifierad()
@@ -137,6 +138,7 @@ Public Class frmMain
     Private Sub mnuArkiv_Save_Click(sender As Object, e As EventArgs) Handles mnuArkiv_Save.Click
         'Spara indatafil
         synolorApp.RecentFiles.SaveInputfile()
+        synolorApp.frm.SetCaptionAndStatusBar(Me, StatusStrip1, Nothing)
 
     End Sub
     Private Sub mnuArkiv_SaveAs_Click(sender As Object, e As EventArgs) Handles mnuArkiv_SaveAs.Click
