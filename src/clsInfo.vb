@@ -3,7 +3,7 @@ Public Class clsInfo
     ''' Opens the user manual (My.Settings.ManualUrl) in the browser. The argument is not used.
     ''' </summary>
     Public Sub ManualWebService(x As Object)
-        Process.Start(My.Settings.ManualUrl)
+        Process.Start("xdg-open", My.Settings.ManualUrl)
 
     End Sub
 End Class

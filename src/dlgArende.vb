@@ -3,7 +3,7 @@
 ''' </summary>
 Public Class dlgArende
     Private Sub OK_Button_Click(sender As Object, e As EventArgs) Handles OK_Button.Click
-        Process.Start("mailto:" & My.Settings.SupportEmail &
+        Process.Start("xdg-open", "mailto:" & My.Settings.SupportEmail &
                       "?subject=" & Uri.EscapeDataString(Application.ProductName & " " & Application.ProductVersion) &
                       "&body=" & Uri.EscapeDataString(txtArende.Text))
 
