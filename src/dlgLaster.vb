@@ -10,7 +10,7 @@ Public Class dlgLaster
         If Not Visible Then Return
         gridLaster.Rows.Clear()
         For Each r In Lista()
-            gridLaster.Rows.Add(r.Benamning, r.Gk, r.Qk, r.Psi0)
+            gridLaster.Rows.Add(r.Benamning, CStr(r.Gk), CStr(r.Qk), CStr(r.Psi0))
         Next
 
     End Sub
@@ -31,7 +31,8 @@ Public Class dlgLaster
     End Function
 
     ''' <summary>
-    ''' Gk, Qk and ψ0 take numbers only: other text is refused, and the cell stays in edit until it holds a number or Esc restores it.
+    ''' Gk, Qk and ψ0 take numbers only: other text is refused, and the cell stays in edit until it
+    ''' holds a number or Esc restores it.
     ''' </summary>
     Private Sub gridLaster_CellValidating(sender As Object, e As DataGridViewCellValidatingEventArgs) Handles gridLaster.CellValidating
         If e.ColumnIndex > 0 AndAlso e.FormattedValue <> "" AndAlso Not IsNumeric(e.FormattedValue) Then
