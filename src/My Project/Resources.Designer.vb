@@ -1,6 +1,4 @@
-'------------------------------------------------------------------------------
-' Typed access to My Project\Resources.resx, in the shape that the resource designer generates.
-'------------------------------------------------------------------------------
+' My.Resources over Resources.resx, in the shape that the resource designer generates.
 Namespace My.Resources
 
     <Global.Microsoft.VisualBasic.HideModuleNameAttribute()>

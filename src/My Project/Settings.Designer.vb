@@ -1,9 +1,6 @@
-'------------------------------------------------------------------------------
-' The program's settings (My.Settings), in the shape that the settings designer generates.
-'------------------------------------------------------------------------------
+' My.Settings, in the shape that the settings designer generates.
 Namespace My
 
-    <Global.System.Runtime.CompilerServices.CompilerGeneratedAttribute()>
     Partial Friend NotInheritable Class MySettings
         Inherits Global.System.Configuration.ApplicationSettingsBase
 
