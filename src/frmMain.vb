@@ -32,11 +32,11 @@ Public Class frmMain
     End Sub
 
     ''' <summary>
-    ''' This handles Resize, not ResizeEnd, so it runs on every step of a drag. Example: a form 1124
+    ''' This runs on every step of a drag, not only at its end. Example: a form 1124
     ''' wide gives a picture 1084 wide. The 100 subtracted from the height leaves room for the menu,
     ''' toolbar and status bar.
     ''' </summary>
-    Private Sub frmMain_ResizeEnd(sender As Object, e As EventArgs) Handles MyBase.Resize
+    Private Sub frmMain_Resize(sender As Object, e As EventArgs) Handles MyBase.Resize
         pictGrafik.Width = Me.Width - 40
         pictGrafik.Height = Me.Height - 100
         synolorApp.frm.SetCaptionAndStatusBar(Me, StatusStrip1, Nothing)
@@ -207,7 +207,7 @@ Public Class frmMain
     ''' <summary>
     ''' Modifierad runs after the modal dialog closes, whichever way it was closed.
     ''' </summary>
-    Private Sub mnuIndata_SnittKrafter_Click(sender As Object, e As EventArgs) Handles mnuIndata_Laster.Click
+    Private Sub mnuIndata_Laster_Click(sender As Object, e As EventArgs) Handles mnuIndata_Laster.Click
         synolorApp.frm.ShowDlgModal(Me, dlgLaster)
         Modifierad()
 
