@@ -131,7 +131,7 @@ Public Class frmMain
         ' Uppdatera text i Form1.ActiveForm-rad längst ner på sidan
         synolorApp.frm.SetCaptionAndStatusBar(Me, StatusStrip1, Nothing)
 
-        ' 2.2.2 Uppdatera NAD-knapp (anv för att kontrollera retroaktivda ändringar)
+        ' Uppdatera NAD-knapp (anv för att kontrollera retroaktivda ändringar)
         Nad_show()
 
     End Sub
